@@ -133,32 +133,32 @@ Err:
         val = LabelGear.Text
         ' Each gear owns two EEPROM bytes at 829 + 2 × (gear − 1), so gear 3 maps to 833.
         If Form1.CalibrateGear = 1 Then
-            Form1.Gear1.Value = val
+            Form1.SpeedGear1.Value = val
             AVR_SetAddress(829)
             If comErr = 1 Then GoTo Err
         End If
         If Form1.CalibrateGear = 2 Then
-            Form1.Gear2.Value = val
+            Form1.SpeedGear2.Value = val
             AVR_SetAddress(831)
             If comErr = 1 Then GoTo Err
         End If
         If Form1.CalibrateGear = 3 Then
-            Form1.Gear3.Value = val
+            Form1.SpeedGear3.Value = val
             AVR_SetAddress(833)
             If comErr = 1 Then GoTo Err
         End If
         If Form1.CalibrateGear = 4 Then
-            Form1.Gear4.Value = val
+            Form1.SpeedGear4.Value = val
             AVR_SetAddress(835)
             If comErr = 1 Then GoTo Err
         End If
         If Form1.CalibrateGear = 5 Then
-            Form1.Gear5.Value = val
+            Form1.SpeedGear5.Value = val
             AVR_SetAddress(837)
             If comErr = 1 Then GoTo Err
         End If
         If Form1.CalibrateGear = 6 Then
-            Form1.Gear6.Value = val
+            Form1.SpeedGear6.Value = val
             AVR_SetAddress(839)
             If comErr = 1 Then GoTo Err
         End If

@@ -12,7 +12,7 @@ Public Class FormTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        DalveLin.My.MyProject.Forms.Form1 = Nothing
+        Fresh()
     End Sub
 
     <Fact>

@@ -13,7 +13,7 @@ Public Class SettingsTextTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        DalveLin.My.MyProject.Forms.Form1 = Nothing
+        Fresh()
     End Sub
 
     Private Shared Function ImageAsHex() As String
