@@ -20,7 +20,11 @@ Friend Class Dialogs
             If dialog.Modal AndAlso dialog.Visible Then
                 timer.Stop()
                 Seen.Add((dialog.Text & ": " & String.Join(" ", TextsOf(dialog))).Trim())
-                answer(dialog)
+                Try
+                    answer(dialog)
+                Catch
+                    dialog.Close()
+                End Try
                 timer.Start()
                 Exit For
             End If
@@ -33,6 +37,17 @@ Friend Class Dialogs
                    Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.DeclaredOnly)
                Where field.FieldType Is GetType(String)
                Select CStr(field.GetValue(dialog))
+    End Function
+
+    ''' <summary>
+    ''' An answer for a file dialog: types the path as the file name and accepts it.
+    ''' </summary>
+    Public Shared Function FileName(ByVal path As String) As Action(Of Form)
+        Return Sub(dialog)
+                   Dim name = dialog.Controls.OfType(Of ComboBox).Single(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown)
+                   name.Text = path
+                   CType(dialog.AcceptButton, Button).PerformClick()
+               End Sub
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -32,6 +32,32 @@ Friend Module Harness
         Return True
     End Function
 
+    ''' <summary>
+    ''' Pumps messages until Form1's Timer1 has ticked once more.
+    ''' </summary>
+    Friend Function Tick(ByVal form As Form1) As Boolean
+        Dim ticked As Boolean = False
+        Dim handler As EventHandler = Sub() ticked = True
+        AddHandler form.Timer1.Tick, handler
+        Try
+            Return Pump(Function() ticked)
+        Finally
+            RemoveHandler form.Timer1.Tick, handler
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Clicks a button of Form1 as a user does: on its tab page, brought to the front first.
+    ''' </summary>
+    Friend Sub Press(ByVal button As Button)
+        Dim parent As Control = button.Parent
+        Do Until TypeOf parent Is TabPage
+            parent = parent.Parent
+        Loop
+        CType(parent.Parent, TabControl).SelectedTab = CType(parent, TabPage)
+        button.PerformClick()
+    End Sub
+
     Friend Sub SetLiveWord(ByVal address As Integer, ByVal value As Integer)
         IgnitionUnit.Live(address) = CByte(value And &HFF)
         IgnitionUnit.Live(address + 1) = CByte(value >> 8)
