@@ -1596,6 +1596,20 @@ Partial Module pdci26v_mod
         ' check runs.
         Form1.NrPickups.Text = avrDataString.Substring(dataStart, dataLength)
 
+        ' Mono's NumericUpDown can take a text set from code for the echo of its own formatting and
+        ' never parse it; setting each box's text anew makes Value take up what it shows, as on .NET.
+        Dim boxes As New List(Of Control) From {Form1}
+        Dim index As Integer = 0
+        Do While index < boxes.Count
+            boxes.AddRange(boxes(index).Controls.Cast(Of Control))
+            If TypeOf boxes(index) Is NumericUpDown Then
+                Dim shown As String = boxes(index).Text
+                boxes(index).Text = ""
+                boxes(index).Text = shown
+            End If
+            index += 1
+        Loop
+
         ' Only a value of exactly 1 brings up the message, and any other nonzero value passes
         ' silently. By this point every control is already filled, so the warning does not stop
         ' the values from being shown. The check is reached only when no field above raised an

@@ -22,6 +22,28 @@ Public Class ProgramJobTests
         Assert.Equal("PDCI-26V", form.TextBoxAVRconnect.Text)
     End Sub
 
+    ''' <summary>
+    ''' Connects, and puts the form's settings with static angle 12.5 and rev limit 12000 into the
+    ''' unit's EEPROM; avrDataString keeps them as text.
+    ''' </summary>
+    Private Sub UnitHolds12Point5And12000()
+        Connect()
+        form.StaticAngle.Value = 12.5D
+        form.RevLimit.Value = 12000
+        CollectData()
+        ConvertAvrStringToEepData(avrDataString)
+        Array.Copy(dataArray, 0, IgnitionUnit.Eeprom, 7, 835)
+    End Sub
+
+    ''' <summary>
+    ''' Picks a File menu item and answers its file dialog with the path.
+    ''' </summary>
+    Private Shared Sub Choose(ByVal item As ToolStripMenuItem, ByVal file As String)
+        Using New Dialogs(Dialogs.FileName(file))
+            item.PerformClick()
+        End Using
+    End Sub
+
     <Theory>
     <InlineData(True, True, 311, "connected", "PDCI-26V", "31", True)>
     <InlineData(True, False, 311, "connected", "not connected", "", False)>
@@ -52,12 +74,7 @@ Public Class ProgramJobTests
 
     <Fact>
     Public Sub ReadShowsTheUnitsSettings()
-        Connect()
-        form.StaticAngle.Value = 12.5D
-        form.RevLimit.Value = 12000
-        CollectData()
-        ConvertAvrStringToEepData(avrDataString)
-        Array.Copy(dataArray, 0, IgnitionUnit.Eeprom, 7, 835)
+        UnitHolds12Point5And12000()
         form.StaticAngle.Value = 20
         form.RevLimit.Value = 1500
 
@@ -86,15 +103,11 @@ Public Class ProgramJobTests
         Connect()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".zee")
         form.StaticAngle.Value = 12.5D
-        Using New Dialogs(Dialogs.FileName(file))
-            form.SaveToolStripMenuItem1.PerformClick()
-        End Using
+        Choose(form.SaveToolStripMenuItem1, file)
         Assert.Contains("05: 12.5 <static angle>", IO.File.ReadAllText(file))
 
         form.StaticAngle.Value = 20
-        Using New Dialogs(Dialogs.FileName(file))
-            form.OpenToolStripMenuItem.PerformClick()
-        End Using
+        Choose(form.OpenToolStripMenuItem, file)
         Assert.Equal(12.5D, form.StaticAngle.Value)
 
         IO.File.WriteAllText(file, IO.File.ReadAllText(file).Replace("01: PDCI-26V", "01: PDCI-13V"))
@@ -106,6 +119,30 @@ Public Class ProgramJobTests
         End Using
         Assert.Equal(20D, form.StaticAngle.Value)
         IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesWhatTheLastOpenOrReadShows()
+        UnitHolds12Point5And12000()
+        Dim a, b, saved, again As String
+        a = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".zee")
+        b = a & ".b.zee" : saved = a & ".saved.zee" : again = a & ".again.zee"
+        IO.File.WriteAllText(a, avrDataString.Replace("05: 12.5 <", "05: 20 <").Replace("06: 12000 <", "06: 9000 <"))
+        IO.File.WriteAllText(b, avrDataString.Replace("05: 12.5 <", "05: 15.5 <").Replace("06: 12000 <", "06: 11000 <"))
+
+        Choose(form.OpenToolStripMenuItem, a)
+        Choose(form.OpenToolStripMenuItem, b)
+        Choose(form.SaveToolStripMenuItem1, saved)
+        Assert.Contains("05: 15.5 <static angle>", IO.File.ReadAllText(saved))
+        Assert.Contains("06: 11000 <rev limit>", IO.File.ReadAllText(saved))
+
+        form.ButtonRead.PerformClick()
+        Choose(form.SaveToolStripMenuItem1, again)
+        Assert.Contains("05: 12.5 <static angle>", IO.File.ReadAllText(again))
+        Assert.Contains("06: 12000 <rev limit>", IO.File.ReadAllText(again))
+        For Each file In {a, b, saved, again}
+            IO.File.Delete(file)
+        Next
     End Sub
 
     <Fact>
