@@ -85,9 +85,12 @@ Public Class UnitLinkTests
     Public Sub DetachedUnitIsAComErrorThatClosesTheDialog()
         IgnitionUnit.Attached = False
         Dim dialog = DalveLin.My.MyProject.Forms.FormCalibrateGears
+        ' Form1's Timer1 runs again once the dialog is closed, and its next tick sets comErr anew.
+        Dim errorAtClose As Integer
+        AddHandler dialog.FormClosed, Sub() errorAtClose = comErr
         dialog.Show()
         Assert.True(Pump(Function() dialog.IsDisposed))
-        Assert.Equal(1, comErr)
+        Assert.Equal(1, errorAtClose)
         Assert.True(form.Enabled)
         Assert.Equal(&HFF, IgnitionUnit.Eeprom(826))
     End Sub
