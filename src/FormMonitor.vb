@@ -123,7 +123,13 @@ LAB_1:
 
     Private Sub FormMonitor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ExitButton = 0
-        ' Form1 is re-enabled on both close paths.
+        ' Form1 is re-enabled on every close path.
         Form1.Enabled = False
+    End Sub
+
+    Private Sub FormMonitor_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Timer1.Enabled = False
+        Form1.Enabled = True
+        Form1.Timer1.Enabled = True
     End Sub
 End Class

@@ -151,6 +151,9 @@ Public Class ProgramJobTests
         form.ConnectToolStripMenuItem.PerformClick()
         Assert.True(DalveLin.My.MyProject.Forms.FormMonitor.Visible)
         DalveLin.My.MyProject.Forms.FormMonitor.Button_Exit.PerformClick()
+        form.ConnectToolStripMenuItem.PerformClick()
+        DalveLin.My.MyProject.Forms.FormMonitor.Close()
+        Assert.True(form.Enabled AndAlso form.Timer1.Enabled)
         form.AboutToolStripMenuItem.PerformClick()
         Dim about = DalveLin.My.MyProject.Forms.FormAbout
         Assert.True(about.Visible)
