@@ -498,8 +498,8 @@ Partial Class Form1
         'GroupBox13
         '
         Me.GroupBox13.BackColor = System.Drawing.Color.Lavender
+        Me.GroupBox13.Controls.Add(Me.LabelCopyIgn2Angle)
         Me.GroupBox13.Controls.Add(Me.ButtonCopyIgn2Angle)
-        Me.GroupBox13.Controls.Add(Me.Button1)
         Me.GroupBox13.Controls.Add(Me.Label385)
         Me.GroupBox13.Controls.Add(Me.GroupBox14)
         Me.GroupBox13.Controls.Add(Me.ButtonCopyIgn2Revs)
@@ -515,23 +515,23 @@ Partial Class Form1
         Me.GroupBox13.TabStop = False
         Me.GroupBox13.Text = "Ignition Map #2"
         '
+        'LabelCopyIgn2Angle
+        '
+        Me.LabelCopyIgn2Angle.AutoSize = True
+        Me.LabelCopyIgn2Angle.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.LabelCopyIgn2Angle.Location = New System.Drawing.Point(544, 22)
+        Me.LabelCopyIgn2Angle.Name = "LabelCopyIgn2Angle"
+        Me.LabelCopyIgn2Angle.Size = New System.Drawing.Size(208, 13)
+        Me.LabelCopyIgn2Angle.TabIndex = 192
+        Me.LabelCopyIgn2Angle.Text = "Copy Angles to Gear Group 2 and 3"
+        '
         'ButtonCopyIgn2Angle
         '
-        Me.ButtonCopyIgn2Angle.AutoSize = True
-        Me.ButtonCopyIgn2Angle.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.ButtonCopyIgn2Angle.Location = New System.Drawing.Point(544, 22)
+        Me.ButtonCopyIgn2Angle.Location = New System.Drawing.Point(518, 18)
         Me.ButtonCopyIgn2Angle.Name = "ButtonCopyIgn2Angle"
-        Me.ButtonCopyIgn2Angle.Size = New System.Drawing.Size(208, 13)
-        Me.ButtonCopyIgn2Angle.TabIndex = 192
-        Me.ButtonCopyIgn2Angle.Text = "Copy Angles to Gear Group 2 and 3"
-        '
-        'Button1
-        '
-        Me.Button1.Location = New System.Drawing.Point(518, 18)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(20, 20)
-        Me.Button1.TabIndex = 191
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.ButtonCopyIgn2Angle.Size = New System.Drawing.Size(20, 20)
+        Me.ButtonCopyIgn2Angle.TabIndex = 191
+        Me.ButtonCopyIgn2Angle.UseVisualStyleBackColor = True
         '
         'Label385
         '

@@ -65,8 +65,8 @@ Partial Class Form1
     Friend WithEvents Label384 As System.Windows.Forms.Label
     Friend WithEvents Label385 As System.Windows.Forms.Label
     Friend WithEvents ButtonCopyIgn2Revs As System.Windows.Forms.Button
-    Friend WithEvents ButtonCopyIgn2Angle As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents LabelCopyIgn2Angle As System.Windows.Forms.Label
+    Friend WithEvents ButtonCopyIgn2Angle As System.Windows.Forms.Button
     Friend WithEvents Label386 As System.Windows.Forms.Label
     Friend WithEvents ButtonCopyIgn1Angle As System.Windows.Forms.Button
     Friend WithEvents Label387 As System.Windows.Forms.Label

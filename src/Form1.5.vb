@@ -69,7 +69,7 @@ Partial Public Class Form1
     ''' Same copy for the ignition timing 2 table: all 25 angles of group 1 go to groups 2 and 3. A
     ''' change to the number of angles must be made in both copy handlers.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub ButtonCopyIgn2Angle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCopyIgn2Angle.Click
 
         'Ignition timing 2
         Ign2Group2Angle1.Value = Ign2Group1Angle1.Value

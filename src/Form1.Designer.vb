@@ -25,8 +25,8 @@ Partial Class Form1
         Me.Advance1 = New System.Windows.Forms.NumericUpDown
         Me.TctMode = New System.Windows.Forms.CheckBox
         Me.GroupBox13 = New System.Windows.Forms.GroupBox
-        Me.ButtonCopyIgn2Angle = New System.Windows.Forms.Label
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.LabelCopyIgn2Angle = New System.Windows.Forms.Label
+        Me.ButtonCopyIgn2Angle = New System.Windows.Forms.Button
         Me.Label385 = New System.Windows.Forms.Label
         Me.GroupBox14 = New System.Windows.Forms.GroupBox
         Me.Ign2Group3Angle25 = New System.Windows.Forms.NumericUpDown

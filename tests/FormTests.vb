@@ -72,7 +72,7 @@ Public Class FormTests
         form.ButtonCopyIgn1Revs.PerformClick()
         form.ButtonCopyIgn2Revs.PerformClick()
         form.ButtonCopyIgn1Angle.PerformClick()
-        form.Button1.PerformClick()
+        form.ButtonCopyIgn2Angle.PerformClick()
         Assert.Equal({4321D, 4321D, 9876D, 9876D, 12.5D, 12.5D, 7.5D, 7.5D},
                      {form.Ign1Group2Rpm7.Value, form.Ign1Group3Rpm7.Value,
                       form.Ign2Group2Rpm25.Value, form.Ign2Group3Rpm25.Value,
