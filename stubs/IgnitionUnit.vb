@@ -1,6 +1,7 @@
 ' Stand-in for the PDCI-26V ignition unit behind the FTDI adapter, and for whether the adapter is
 ' plugged in: neither can be had here. The unit keeps an EEPROM, its live-data bytes and its
-' identity, and answers each command of the program's protocol (pdci26v_mod.7.vb) from them.
+' identity, and answers each command of the program's protocol (pdci26v_mod.AvrProtocol.vb)
+' from them.
 ' For a run by hand, the file named by PDCI26V_UNIT sets its starting state, one "key: value"
 ' line each (see README); without it: adapter plugged in, unit attached, EEPROM blank, live data
 ' zero, type 311, software 3.1.

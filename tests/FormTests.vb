@@ -1,5 +1,6 @@
 ''' <summary>
-''' The jobs of Form1.3.vb, Form1.4.vb and Form1.5.vb on the program's own Form1 default instance.
+''' The jobs of Form1.IgnitionPoints.vb, Form1.PvPointsAndRevCopies.vb and
+''' Form1.AngleCopiesAndGearSensors.vb on the program's own Form1 default instance.
 ''' </summary>
 Public Class FormTests
     Implements IDisposable
